@@ -231,7 +231,7 @@ Module modErrorList
 	Public Const ERR_READEXPANDEDPOINTSSTATUS As Integer = vbObjectError + 5615
 	Public Const ERR_READAREAOPTIONSSTATUS As Integer = vbObjectError + 5616
 	Public Const ERR_READKEYPADOPTIONSSTATUS As Integer = vbObjectError + 5617
-	Public Const ERR_READFLAGSTATUS As Integer = vbObjectError + 5600
+	Public Const ERR_READFLAGSTATUS As Integer = vbObjectError + 5618
 
 	''' <summary>
 	''' This block extends the shared pattern with 5719 and 5720. Those two have no matching entry
