@@ -53,7 +53,7 @@ Module modErrorList
 	Public Const ERR_TIMEOUT As Integer = vbObjectError + 5031
 	Public Const ERR_PORTINUSE As Integer = vbObjectError + 5032
 	Public Const ERR_INVALIDHOST As Integer = vbObjectError + 5033
-	Public Const ERR_INCOMINGRINGINGNG As Integer = vbObjectError + 5034
+	Public Const ERR_INCOMINGRINGING As Integer = vbObjectError + 5034
 	Public Const ERR_MODEM_BUSY As Integer = vbObjectError + 5035
 	Public Const ERR_INACTIVITY_TIMEOUT As Integer = vbObjectError + 5036
     Public Const ERR_CHAR_TIMEOUT As Integer = vbObjectError + 5037
@@ -255,7 +255,7 @@ Module modErrorList
 	Public Const ERR_SENDREQEXPANDEDPOINTSSTATUS As Integer = vbObjectError + 5715
 	Public Const ERR_SENDREQAREAOPTIONSSTATUS As Integer = vbObjectError + 5716
 	Public Const ERR_SENDREQKEYPADOPTIONSSTATUS As Integer = vbObjectError + 5717
-	Public Const ERR_SENDREQFLAGTATUS As Integer = vbObjectError + 5718
+	Public Const ERR_SENDREQFLAGSTATUS As Integer = vbObjectError + 5718
 	Public Const ERR_SENDREQMICPSTATUS As Integer = vbObjectError + 5719
 	Public Const ERR_SENDREQINTDIAGSTATUS As Integer = vbObjectError + 5720
 
