@@ -24,7 +24,7 @@ Handler:
     <Fact>
     Public Sub NoTwoIntegerCodesShareANumber()
         Dim codes = GetType(modErrorList).GetFields(BindingFlags.Public Or BindingFlags.Static).
-            Where(Function(f) f.FieldType Is GetType(Integer))
+            Where(Function(f) f.FieldType Is GetType(Integer)).ToList()
         Dim duplicates = codes.GroupBy(Function(f) CInt(f.GetValue(Nothing))).Where(Function(g) g.Count() > 1).
             Select(Function(g) String.Join(" = ", g.Select(Function(f) f.Name)))
         Assert.True(codes.Count() > 200)
